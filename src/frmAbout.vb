@@ -1,0 +1,9 @@
+''' <summary>
+''' Info window, opened from Info > Info in the main window's toolbar.
+''' </summary>
+Public Class frmAbout
+
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        Me.Close()
+    End Sub
+End Class
