@@ -252,26 +252,26 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' KeyDown and MouseDown fire before the control moves the caret, so the label shows the
-    ''' position from before this key or click.
+    ''' KeyUp and MouseUp fire after the control has moved the caret, so the label shows the
+    ''' position after this key or click.
     ''' </summary>
-    Private Sub rtfLeft_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtfLeft.KeyDown
+    Private Sub rtfLeft_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtfLeft.KeyUp
         posLeftCursor()
 
     End Sub
 
-    Private Sub rtfLeft_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles rtfLeft.MouseDown
+    Private Sub rtfLeft_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles rtfLeft.MouseUp
         posLeftCursor()
     End Sub
 
     Private Sub rtfLeft_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfLeft.TextChanged
     End Sub
 
-    Private Sub rtfRight_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtfRight.KeyDown
+    Private Sub rtfRight_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtfRight.KeyUp
         posRightCursor()
     End Sub
 
-    Private Sub rtfRight_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles rtfRight.MouseDown
+    Private Sub rtfRight_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles rtfRight.MouseUp
         posRightCursor()
     End Sub
 
