@@ -1,5 +1,3 @@
-Imports System.Runtime.ExceptionServices
-
 ''' <summary>
 ''' Runs the program as a user starts it, through its own entry point, and drives its windows.
 ''' </summary>

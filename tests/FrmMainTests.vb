@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>
 ''' One test for each job of the main window, driven as a user drives it.
 ''' </summary>
