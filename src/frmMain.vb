@@ -40,9 +40,9 @@ Public Class frmMain
         testo1 = testo1.Replace(Chr(151), "&mdash;") ' = &mdash;     
         testo1 = testo1.Replace(Chr(161), "&iexcl;") '¡ = &iexcl;     
         testo1 = testo1.Replace(Chr(191), "&iquest;")  '¿ = &iquest;  
-        ' Every straight double quote is escaped, including those around attribute values inside
-        ' HTML tags of the loaded page.
-        testo1 = testo1.Replace(Chr(34), "&quot;")   '" = &quot;     
+        ' Straight double quotes are escaped in the text only; those around attribute values inside
+        ' HTML tags of the loaded page stay, so the markup still works.
+        testo1 = Regex.Replace(testo1, "<[^>]*>|""", Function(m) If(m.Value = Chr(34), "&quot;", m.Value))   '" = &quot;     
         testo1 = testo1.Replace(Chr(147), "&ldquo;") '" = &ldquo;  
         testo1 = testo1.Replace(Chr(148), "&rdquo;") '" = &rdquo;
         testo1 = testo1.Replace(Chr(145), "&lsquo;") ' = &lsquo;     

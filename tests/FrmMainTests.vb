@@ -31,9 +31,9 @@ Public Class FrmMainTests
     Public Sub ConvertWritesEntitiesOrSaysThereIsNoText()
         Dim message As Object = Nothing
         App.Run(Sub(main)
-                    main.rtfLeft.Text = "Café ""5 €"" & ©"
+                    main.rtfLeft.Text = "<b title=""x"">Café ""5 €"" & ©</b>"
                     main.ToolStripButton1.PerformClick()
-                    Assert.Equal("Caf&eacute; &quot;5 &euro;&quot; &amp; &copy;", main.rtfRight.Text)
+                    Assert.Equal("<b title=""x"">Caf&eacute; &quot;5 &euro;&quot; &amp; &copy;</b>", main.rtfRight.Text)
 
                     main.rtfLeft.Text = ""
                     App.OnDialog(main, Sub(box)
@@ -42,7 +42,7 @@ Public Class FrmMainTests
                                            box.Controls.OfType(Of Button)().First().PerformClick()
                                        End Sub)
                     main.ToolStripButton1.PerformClick()
-                    Assert.Equal("Caf&eacute; &quot;5 &euro;&quot; &amp; &copy;", main.rtfRight.Text)
+                    Assert.Equal("<b title=""x"">Caf&eacute; &quot;5 &euro;&quot; &amp; &copy;</b>", main.rtfRight.Text)
                 End Sub)
         Assert.Equal("No text to covert!", message)
     End Sub
