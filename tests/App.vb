@@ -6,7 +6,8 @@ Friend Module App
     ''' <summary>
     ''' Starts the entry point on a thread of its own; once the main window shows, hands it to
     ''' drive, then closes it so that the entry point returns. A failure in drive, or in a window
-    ''' it opens, comes back to the test.
+    ''' it opens, comes back to the test; a program that does not end within a minute fails it, and
+    ''' its thread, a background one, does not keep the test run alive.
     ''' </summary>
     Friend Sub Run(ByVal drive As Action(Of frmMain))
         Dim failure As ExceptionDispatchInfo = Nothing
@@ -34,6 +35,7 @@ Friend Module App
                 End Try
             End Sub, ThreadStart))
         ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
         ui.Start()
         Assert.True(ui.Join(TimeSpan.FromMinutes(1)), "the program did not end")
         If failure IsNot Nothing Then failure.Throw()
