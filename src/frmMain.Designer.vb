@@ -42,7 +42,7 @@ Partial Class frmMain
         Me.ctMenuLeft = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.CutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.PastToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PasteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator
         Me.SelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator
@@ -204,7 +204,7 @@ Partial Class frmMain
         '
         'ctMenuLeft
         '
-        Me.ctMenuLeft.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolStripMenuItem, Me.CopyToolStripMenuItem, Me.PastToolStripMenuItem, Me.ToolStripMenuItem1, Me.SelectAllToolStripMenuItem, Me.ToolStripMenuItem2, Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ToolStripMenuItem3})
+        Me.ctMenuLeft.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolStripMenuItem, Me.CopyToolStripMenuItem, Me.PasteToolStripMenuItem, Me.ToolStripMenuItem1, Me.SelectAllToolStripMenuItem, Me.ToolStripMenuItem2, Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ToolStripMenuItem3})
         Me.ctMenuLeft.Name = "ctMenuLeft"
         Me.ctMenuLeft.Size = New System.Drawing.Size(129, 154)
         '
@@ -222,12 +222,12 @@ Partial Class frmMain
         Me.CopyToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
         Me.CopyToolStripMenuItem.Text = "Copy"
         '
-        'PastToolStripMenuItem
+        'PasteToolStripMenuItem
         '
-        Me.PastToolStripMenuItem.Image = My.Resources.Resources.page_paste
-        Me.PastToolStripMenuItem.Name = "PastToolStripMenuItem"
-        Me.PastToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
-        Me.PastToolStripMenuItem.Text = "Paste"
+        Me.PasteToolStripMenuItem.Image = My.Resources.Resources.page_paste
+        Me.PasteToolStripMenuItem.Name = "PasteToolStripMenuItem"
+        Me.PasteToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
+        Me.PasteToolStripMenuItem.Text = "Paste"
         '
         'ToolStripMenuItem1
         '
@@ -427,7 +427,7 @@ Partial Class frmMain
     Friend WithEvents ctMenuLeft As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PastToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator

@@ -235,7 +235,7 @@ Public Class frmMain
         rtfLeft.Copy()
     End Sub
 
-    Private Sub PastToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PastToolStripMenuItem.Click
+    Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
         rtfLeft.Paste()
     End Sub
 

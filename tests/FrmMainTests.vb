@@ -61,7 +61,7 @@ Public Class FrmMainTests
     <Fact>
     Public Sub EachContextMenuEditsItsOwnPane()
         App.Run(Sub(main)
-                    EditsOnly(main.rtfLeft, main.rtfRight, main.CutToolStripMenuItem, main.CopyToolStripMenuItem, main.PastToolStripMenuItem,
+                    EditsOnly(main.rtfLeft, main.rtfRight, main.CutToolStripMenuItem, main.CopyToolStripMenuItem, main.PasteToolStripMenuItem,
                               main.SelectAllToolStripMenuItem, main.UndoToolStripMenuItem, main.RedoToolStripMenuItem)
                     EditsOnly(main.rtfRight, main.rtfLeft, main.CutToolStripMenuItem1, main.CopyToolStripMenuItem4, main.PasteToolStripMenuItem4,
                               main.SelectAllToolStripMenuItem1, main.UndoToolStripMenuItem1, main.RedoToolStripMenuItem1)
