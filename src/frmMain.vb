@@ -121,7 +121,7 @@ Public Class frmMain
     End Function
 
     Public Function posLeftCursor()
-        Dim numrigariga As Integer
+        Dim inizioRiga As Integer
         Dim righe As Integer
         Dim riga As Integer
         Dim colonna As Integer
@@ -133,9 +133,9 @@ Public Class frmMain
         riga = rtfLeft.GetLineFromCharIndex(rtfLeft.SelectionStart)
         ' Subtracting this first-character index from SelectionStart gives the zero-based column
         ' on the caret's line.
-        numrigariga = rtfLeft.GetFirstCharIndexFromLine(riga)
+        inizioRiga = rtfLeft.GetFirstCharIndexFromLine(riga)
         'numero caretteri
-        colonna = rtfLeft.SelectionStart - numrigariga
+        colonna = rtfLeft.SelectionStart - inizioRiga
 
         Dim resultTxt As String
         resultTxt = String.Format("Position: line {0}/{1}, Char{2}", _
@@ -150,7 +150,7 @@ Public Class frmMain
     ''' Same computation as posLeftCursor, applied to rtfRight and lblRPosition.
     ''' </summary>
     Public Function posRightCursor()
-        Dim numrigariga As Integer
+        Dim inizioRiga As Integer
         Dim righe As Integer
         Dim riga As Integer
         Dim colonna As Integer
@@ -160,9 +160,9 @@ Public Class frmMain
 
         'numero di riga del curosre
         riga = rtfRight.GetLineFromCharIndex(rtfRight.SelectionStart)
-        numrigariga = rtfRight.GetFirstCharIndexFromLine(riga)
+        inizioRiga = rtfRight.GetFirstCharIndexFromLine(riga)
         'numero caretteri
-        colonna = rtfRight.SelectionStart - numrigariga
+        colonna = rtfRight.SelectionStart - inizioRiga
 
         Dim resultTxt As String
         resultTxt = String.Format("Position: line {0}/{1}, Char{2}", _
